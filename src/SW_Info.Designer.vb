@@ -39,8 +39,7 @@ Partial Class SW_Info
         Me.TextBox1.Size = New System.Drawing.Size(316, 108)
         Me.TextBox1.TabIndex = 0
         Me.TextBox1.TabStop = False
-        Me.TextBox1.Text = "Basic Hold'em" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-                    "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        Me.TextBox1.Text = "Basic Hold'em" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
                     "Version 1.0"
         '
         'SW_Info
