@@ -1,6 +1,6 @@
 ''' <summary>
-''' Drives the real forms as a user would: a test finds a button by its name or a menu entry by its
-''' text and clicks it, then looks at the windows that are open.
+''' Drives the real forms as a user would: a test finds a button by its caption (the main window's
+''' by its name) or a menu entry by its text and clicks it, then looks at the windows that are open.
 ''' </summary>
 Public Class CourseTests
     Implements IDisposable
