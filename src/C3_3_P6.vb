@@ -35,12 +35,16 @@ Public Class C3_3_P6
     End Sub
 
     Private Sub Button5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button5.MouseMove
+        Dim oldImage As Image = Button5.Image
         Button5.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Button5.ForeColor = System.Drawing.Color.White
     End Sub
 
     Private Sub Button2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button2.MouseMove
+        Dim oldImage As Image = Button2.Image
         Button2.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         Button2.ForeColor = System.Drawing.Color.White
     End Sub
 
