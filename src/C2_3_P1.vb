@@ -208,12 +208,11 @@ Public Class C2_3_P1
     End Sub
 
     ''' <summary>
-    ''' Hover effect. FlatStyle 0 is Flat and 1 is Popup, so the button flattens and its text turns
-    ''' white while the mouse is over it. MouseMove fires repeatedly, but the values it sets never
-    ''' change.
+    ''' Hover effect: the button flattens and its text turns white while the mouse is over it.
+    ''' MouseMove fires repeatedly, but the values it sets never change.
     ''' </summary>
     Private Sub Button26_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button26.MouseMove
-        Button26.FlatStyle = 0
+        Button26.FlatStyle = FlatStyle.Flat
         Button26.BackColor = Color.Black
         Button26.ForeColor = Color.White
     End Sub
@@ -223,7 +222,7 @@ Public Class C2_3_P1
     ''' same as before the mouse entered.
     ''' </summary>
     Private Sub Button26_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button26.MouseLeave
-        Button26.FlatStyle = 1
+        Button26.FlatStyle = FlatStyle.Popup
         Button26.BackColor = Color.Black
         Button26.ForeColor = Color.Silver
     End Sub
@@ -232,7 +231,7 @@ Public Class C2_3_P1
     ''' Same hover effect as Button26, applied to "Back".
     ''' </summary>
     Private Sub Button1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseMove
-        Button1.FlatStyle = 0
+        Button1.FlatStyle = FlatStyle.Flat
         Button1.BackColor = Color.Black
         Button1.ForeColor = Color.White
     End Sub
@@ -241,7 +240,7 @@ Public Class C2_3_P1
     ''' Restores the designer's Popup style and silver text for "Back".
     ''' </summary>
     Private Sub Button1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseLeave
-        Button1.FlatStyle = 1
+        Button1.FlatStyle = FlatStyle.Popup
         Button1.BackColor = Color.Black
         Button1.ForeColor = Color.Silver
     End Sub

@@ -227,10 +227,9 @@ Public Class C3_2_P3
     End Sub
 
     Private Sub Button26_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button26.MouseMove
-        ' In the FlatStyle enum, 0 is Flat and 1 is Popup. MouseMove fires repeatedly while the
-        ' pointer moves over the button, but reassigning the same values each time leaves the look
-        ' unchanged.
-        Me.Button26.FlatStyle = 0
+        ' MouseMove fires repeatedly while the pointer moves over the button, but reassigning the
+        ' same values each time leaves the look unchanged.
+        Me.Button26.FlatStyle = FlatStyle.Flat
         Button26.BackColor = Color.Black
         Button26.ForeColor = Color.White
     End Sub
@@ -238,20 +237,20 @@ Public Class C3_2_P3
     Private Sub Button26_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button26.MouseLeave
         ' Restores the designer's Popup style and Silver text, so the highlight lasts only while
         ' the pointer is over the button.
-        Me.Button26.FlatStyle = 1
+        Me.Button26.FlatStyle = FlatStyle.Popup
         Button26.BackColor = Color.Black
         Button26.ForeColor = Color.Silver
     End Sub
 
     Private Sub Button3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button3.MouseMove
         ' Same hover highlight as the Continue button, applied to Back.
-        Me.Button3.FlatStyle = 0
+        Me.Button3.FlatStyle = FlatStyle.Flat
         Button3.BackColor = Color.Black
         Button3.ForeColor = Color.White
     End Sub
 
     Private Sub Button3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.MouseLeave
-        Me.Button3.FlatStyle = 1
+        Me.Button3.FlatStyle = FlatStyle.Popup
         Button3.BackColor = Color.Black
         Button3.ForeColor = Color.Silver
     End Sub

@@ -229,21 +229,21 @@ Public Class C3_3_P2
 
     ''' <summary>
     ''' MouseMove fires repeatedly while the pointer is over the button, so these assignments run on
-    ''' every move. FlatStyle 0 is FlatStyle.Flat, and the white text marks the hover state.
+    ''' every move. The flat style and white text mark the hover state.
     ''' </summary>
     Private Sub Button26_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button26.MouseMove
-        Button26.FlatStyle = 0
+        Button26.FlatStyle = FlatStyle.Flat
         Button26.BackColor = Color.Black
         Button26.ForeColor = Color.White
 
     End Sub
 
     ''' <summary>
-    ''' Restores the look set in the designer: FlatStyle 1 is FlatStyle.Popup with silver text.
+    ''' Restores the look set in the designer: the Popup style with silver text.
     ''' Without this handler, the button would keep its hover style after the pointer leaves.
     ''' </summary>
     Private Sub Button26_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button26.MouseLeave
-        Button26.FlatStyle = 1
+        Button26.FlatStyle = FlatStyle.Popup
         Button26.BackColor = Color.Black
         Button26.ForeColor = Color.Silver
     End Sub
@@ -253,13 +253,13 @@ Public Class C3_3_P2
     ''' and Popup with silver text when the pointer leaves.
     ''' </summary>
     Private Sub Button1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseMove
-        Button1.FlatStyle = 0
+        Button1.FlatStyle = FlatStyle.Flat
         Button1.BackColor = Color.Black
         Button1.ForeColor = Color.White
     End Sub
 
     Private Sub Button1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseLeave
-        Button1.FlatStyle = 1
+        Button1.FlatStyle = FlatStyle.Popup
         Button1.BackColor = Color.Black
         Button1.ForeColor = Color.Silver
 
