@@ -14,8 +14,8 @@ Public Class C1_3_P5
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim C1_3_P1 As New C2_1_P1
-        C1_3_P1.Show()
+        Dim form As New C2_1_P1
+        form.Show()
         Me.Close()
 
     End Sub

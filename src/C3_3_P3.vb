@@ -5,16 +5,16 @@
 Public Class C3_3_P3
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim chapter_2_3_page_2 As New C3_3_P4
-        chapter_2_3_page_2.Show()
+        Dim chapter_3_3_p4 As New C3_3_P4
+        chapter_3_3_p4.Show()
         Me.Close()
 
 
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Dim chapter_2_2_page_2 As New C3_3_P2
-        chapter_2_2_page_2.Show()
+        Dim chapter_3_3_p2 As New C3_3_P2
+        chapter_3_3_p2.Show()
         Me.Close()
     End Sub
 

@@ -171,16 +171,16 @@ Public Class C3_6_P2
     ''' </summary>
     Private Sub MenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem35.Click
 
-        Dim C4_2_P1 As New C4_1o2_P1
-        C4_2_P1.Show()
+        Dim C4_1o2_P1 As New C4_1o2_P1
+        C4_1o2_P1.Show()
         Me.Close()
 
     End Sub
 
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
 
-        Dim C4_2_P1 As New C4_1o2_P1
-        C4_2_P1.Show()
+        Dim C4_1o2_P1 As New C4_1o2_P1
+        C4_1o2_P1.Show()
         Me.Close()
 
     End Sub
@@ -198,8 +198,8 @@ Public Class C3_6_P2
     ''' </summary>
     Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem27.Click
 
-        Dim C4_3_P1 As New C4_4_P1
-        C4_3_P1.Show()
+        Dim C4_4_P1 As New C4_4_P1
+        C4_4_P1.Show()
         Me.Close()
 
     End Sub
