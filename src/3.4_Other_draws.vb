@@ -21,14 +21,14 @@ Public Class C3_4_P1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim WinMainInterface As New C3_5_P1
-        WinMainInterface.Show()
+        Dim form As New C3_5_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim WinMainInterface As New C3_3_P6
-        WinMainInterface.Show()
+        Dim form As New C3_3_P6
+        form.Show()
         Me.Close()
     End Sub
 
@@ -48,29 +48,29 @@ Public Class C3_4_P1
         ' Each chapter entry follows the same order: build the target page, show it, then close
         ' this one. The next page is therefore already on screen when this window goes away, and
         ' since it is not owned by this form, it stays open after Me.Close.
-        Dim WinMainInterface As New _1_1_Intro
-        WinMainInterface.Show()
+        Dim form As New _1_1_Intro
+        form.Show()
         Me.Close()
     End Sub
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
-        Dim WinMainInterface As New _1_2_Definition_of_hands
-        WinMainInterface.Show()
+        Dim form As New _1_2_Definition_of_hands
+        form.Show()
         Me.Close()
     End Sub
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
-        Dim WinMainInterface As New _1_3_HoldemRules
-        WinMainInterface.Show()
+        Dim form As New _1_3_HoldemRules
+        form.Show()
         Me.Close()
     End Sub
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        Dim WinMainInterface As New C2_1_P1
-        WinMainInterface.Show()
+        Dim form As New C2_1_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Dim WinMainInterface As New C2_2_P1
-        WinMainInterface.Show()
+        Dim form As New C2_2_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -78,32 +78,32 @@ Public Class C3_4_P1
     End Sub
 
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
-        Dim WinMainInterface As New C2_3_P1
-        WinMainInterface.Show()
+        Dim form As New C2_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
 
     Private Sub MenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem38.Click
-        Dim WinMainInterface As New C2_4_P1
-        WinMainInterface.Show()
+        Dim form As New C2_4_P1
+        form.Show()
         Me.Close()
     End Sub
     Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem13.Click
-        Dim WinMainInterface As New C3_1_P1
-        WinMainInterface.Show()
+        Dim form As New C3_1_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem33.Click
-        Dim WinMainInterface As New C3_2_P1
-        WinMainInterface.Show()
+        Dim form As New C3_2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem34.Click
-        Dim WinMainInterface As New C3_3_P1
-        WinMainInterface.Show()
+        Dim form As New C3_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -112,19 +112,19 @@ Public Class C3_4_P1
     ''' back to the state the designer sets.
     ''' </summary>
     Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
-        Dim WinMainInterface As New C3_4_P1
-        WinMainInterface.Show()
+        Dim form As New C3_4_P1
+        form.Show()
         Me.Close()
     End Sub
     Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
-        Dim WinMainInterface As New C3_5_P1
-        WinMainInterface.Show()
+        Dim form As New C3_5_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem24.Click
-        Dim WinMainInterface As New C3_6_P1
-        WinMainInterface.Show()
+        Dim form As New C3_6_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -133,46 +133,46 @@ Public Class C3_4_P1
     ''' lines lead to the same page.
     ''' </summary>
     Private Sub MenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem35.Click
-        Dim WinMainInterface As New C4_1o2_P1
-        WinMainInterface.Show()
+        Dim form As New C4_1o2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
-        Dim WinMainInterface As New C4_1o2_P1
-        WinMainInterface.Show()
+        Dim form As New C4_1o2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
-        Dim WinMainInterface As New C4_3_P1
-        WinMainInterface.Show()
+        Dim form As New C4_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem27.Click
-        Dim WinMainInterface As New C4_4_P1
-        WinMainInterface.Show()
+        Dim form As New C4_4_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem30.Click
-        Dim WinMainInterface As New C5_1_P1
-        WinMainInterface.Show()
+        Dim form As New C5_1_P1
+        form.Show()
         Me.Close()
     End Sub
 
 
     Private Sub MenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
-        Dim WinMainInterface As New C5_2_P1
-        WinMainInterface.Show()
+        Dim form As New C5_2_P1
+        form.Show()
         Me.Close()
     End Sub
 
 
     Private Sub MenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem32.Click
-        Dim WinMainInterface As New C5_3_P1
-        WinMainInterface.Show()
+        Dim form As New C5_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -218,16 +218,16 @@ Public Class C3_4_P1
     ''' Continue button: goes forward to C3_5_P1, the same page the 3.5 Summary menu entry opens.
     ''' </summary>
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
-        Dim WinMainInterface As New C3_5_P1
-        WinMainInterface.Show()
+        Dim form As New C3_5_P1
+        form.Show()
         Me.Close()
     End Sub
     ''' <summary>
     ''' Back button: returns to C3_3_P6, using the same show-then-close order as the menu entries.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim WinMainInterface As New C3_3_P6
-        WinMainInterface.Show()
+        Dim form As New C3_3_P6
+        form.Show()
         Me.Close()
     End Sub
     ''' <summary>

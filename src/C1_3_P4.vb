@@ -7,14 +7,14 @@
 Public Class C1_3_P4
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim thread1 As New sub1_3_1
-        thread1.Show()
+        Dim form As New sub1_3_1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim thread1 As New C1_3_P5
-        thread1.Show()
+        Dim form As New C1_3_P5
+        form.Show()
         Me.Close()
     End Sub
 
@@ -34,35 +34,35 @@ Public Class C1_3_P4
     ''' separators and chapter headings have no handler, so clicking them does nothing.
     ''' </summary>
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        Dim thread1 As New _1_1_Intro
-        thread1.Show()
+        Dim form As New _1_1_Intro
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
-        Dim thread1 As New _1_2_Definition_of_hands
-        thread1.Show()
+        Dim form As New _1_2_Definition_of_hands
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
         ' The "1.3 Hold'em rules" entry opens the first page of this same chapter as a new form,
         ' even though this page already belongs to that chapter.
-        Dim thread1 As New _1_3_HoldemRules
-        thread1.Show()
+        Dim form As New _1_3_HoldemRules
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        Dim thread1 As New C2_1_P1
-        thread1.Show()
+        Dim form As New C2_1_P1
+        form.Show()
         Me.Close()
     End Sub
 
   
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Dim thread1 As New C2_2_P1
-        thread1.Show()
+        Dim form As New C2_2_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -71,50 +71,50 @@ Public Class C1_3_P4
     End Sub
 
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
-        Dim thread1 As New C2_3_P1
-        thread1.Show()
+        Dim form As New C2_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem38.Click
-        Dim thread1 As New C2_4_P1
-        thread1.Show()
+        Dim form As New C2_4_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem13.Click
-        Dim thread1 As New C3_1_P1
-        thread1.Show()
+        Dim form As New C3_1_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem33.Click
-        Dim thread1 As New C3_2_P1
-        thread1.Show()
+        Dim form As New C3_2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem34.Click
-        Dim thread1 As New C3_3_P1
-        thread1.Show()
+        Dim form As New C3_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
-        Dim thread1 As New C3_4_P1
-        thread1.Show()
+        Dim form As New C3_4_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
-        Dim thread1 As New C3_5_P1
-        thread1.Show()
+        Dim form As New C3_5_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem24.Click
-        Dim thread1 As New C3_6_P1
-        thread1.Show()
+        Dim form As New C3_6_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -122,45 +122,45 @@ Public Class C1_3_P4
     ''' Both "4.1 Intro" and "4.2 Flop play" open the same page, C4_1o2_P1.
     ''' </summary>
     Private Sub MenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem35.Click
-        Dim thread1 As New C4_1o2_P1
-        thread1.Show()
+        Dim form As New C4_1o2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
-        Dim thread1 As New C4_1o2_P1
-        thread1.Show()
+        Dim form As New C4_1o2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
-        Dim thread1 As New C4_3_P1
-        thread1.Show()
+        Dim form As New C4_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem27.Click
-        Dim thread1 As New C4_4_P1
-        thread1.Show()
+        Dim form As New C4_4_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem30.Click
-        Dim thread1 As New C5_1_P1
-        thread1.Show()
+        Dim form As New C5_1_P1
+        form.Show()
         Me.Close()
     End Sub
 
 
     Private Sub MenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
-        Dim thread1 As New C5_2_P1
-        thread1.Show()
+        Dim form As New C5_2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem32.Click
-        Dim thread1 As New C5_3_P1
-        thread1.Show()
+        Dim form As New C5_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -172,14 +172,14 @@ Public Class C1_3_P4
     ''' </summary>
     Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
 
-        Dim thread1 As New help
+        Dim form As New help
 
         If help_short = 0 Then
-            thread1.Show()
+            form.Show()
 
             help_short = 1
 
-            thread1.Activate()
+            form.Activate()
         End If
     End Sub
 
@@ -190,12 +190,12 @@ Public Class C1_3_P4
     ''' </summary>
     Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
 
-        Dim thread1 As New Dictionary
+        Dim form As New Dictionary
 
         If glossary_short = 0 Then
-            thread1.Show()
+            form.Show()
 
-            thread1.Activate()
+            form.Activate()
 
             glossary_short = 1
         End If
@@ -206,12 +206,12 @@ Public Class C1_3_P4
     ''' order of steps as the glossary item.
     ''' </summary>
     Private Sub MenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem42.Click
-        Dim thread1 As New SW_Info
+        Dim form As New SW_Info
 
         If sw_info_short = 0 Then
-            thread1.Show()
+            form.Show()
 
-            thread1.Activate()
+            form.Activate()
 
             sw_info_short = 1
         End If
@@ -221,8 +221,8 @@ Public Class C1_3_P4
     ''' Continue moves forward to the next page of this chapter, C1_3_P5.
     ''' </summary>
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
-        Dim thread1 As New C1_3_P5
-        thread1.Show()
+        Dim form As New C1_3_P5
+        form.Show()
         Me.Close()
     End Sub
 
@@ -230,8 +230,8 @@ Public Class C1_3_P4
     ''' Back returns to the page sub1_3_1.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim thread1 As New sub1_3_1
-        thread1.Show()
+        Dim form As New sub1_3_1
+        form.Show()
         Me.Close()
     End Sub
 

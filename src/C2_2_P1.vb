@@ -45,32 +45,32 @@ Public Class C2_2_P1
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
         ' Every chapter jump follows the same order: create the target page, show it, then close
         ' this one, so the new window is on screen before this form goes away.
-        Dim main_int As New _1_1_Intro()
-        main_int.Show()
+        Dim page As New _1_1_Intro()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
-        Dim main_int As New _1_2_Definition_of_hands()
-        main_int.Show()
+        Dim page As New _1_2_Definition_of_hands()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
-        Dim main_int As New _1_3_HoldemRules()
-        main_int.Show()
+        Dim page As New _1_3_HoldemRules()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        Dim main_int As New C2_1_P1()
-        main_int.Show()
+        Dim page As New C2_1_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Dim main_int As New C2_2_P1()
-        main_int.Show()
+        Dim page As New C2_2_P1()
+        page.Show()
         Me.Close()
     End Sub
 
@@ -79,93 +79,93 @@ Public Class C2_2_P1
     End Sub
 
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
-        Dim main_int As New C2_3_P1()
-        main_int.Show()
+        Dim page As New C2_3_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem38.Click
-        Dim main_int As New C2_4_P1()
-        main_int.Show()
+        Dim page As New C2_4_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem13.Click
-        Dim main_int As New C3_1_P1()
-        main_int.Show()
+        Dim page As New C3_1_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem33.Click
-        Dim main_int As New C3_2_P1()
-        main_int.Show()
+        Dim page As New C3_2_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem34.Click
-        Dim main_int As New C3_3_P1()
-        main_int.Show()
+        Dim page As New C3_3_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
-        Dim main_int As New C3_4_P1()
-        main_int.Show()
+        Dim page As New C3_4_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
-        Dim main_int As New C3_5_P1()
-        main_int.Show()
+        Dim page As New C3_5_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem24.Click
-        Dim main_int As New C3_6_P1()
-        main_int.Show()
+        Dim page As New C3_6_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem35.Click
         ' 4.1 Intro and 4.2 Flop play (MenuItem25) both open the same C4_1o2_P1 page.
-        Dim main_int As New C4_1o2_P1()
-        main_int.Show()
+        Dim page As New C4_1o2_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
-        Dim main_int As New C4_1o2_P1()
-        main_int.Show()
+        Dim page As New C4_1o2_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
-        Dim main_int As New C4_3_P1()
-        main_int.Show()
+        Dim page As New C4_3_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem27.Click
-        Dim main_int As New C4_4_P1()
-        main_int.Show()
+        Dim page As New C4_4_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem30.Click
-        Dim main_int As New C5_1_P1()
-        main_int.Show()
+        Dim page As New C5_1_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
-        Dim main_int As New C5_2_P1()
-        main_int.Show()
+        Dim page As New C5_2_P1()
+        page.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem32.Click
-        Dim main_int As New C5_3_P1()
-        main_int.Show()
+        Dim page As New C5_3_P1()
+        page.Show()
         Me.Close()
     End Sub
 
@@ -206,8 +206,8 @@ Public Class C2_2_P1
     ''' Continue moves forward to the next page, C2_2_P2.
     ''' </summary>
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
-        Dim main_int As New C2_2_P2()
-        main_int.Show()
+        Dim page As New C2_2_P2()
+        page.Show()
         Me.Close()
     End Sub
 
@@ -215,8 +215,8 @@ Public Class C2_2_P1
     ''' Back returns to the previous page, C2_1_P1.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim main_int As New C2_1_P1()
-        main_int.Show()
+        Dim page As New C2_1_P1()
+        page.Show()
         Me.Close()
     End Sub
 

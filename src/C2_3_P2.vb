@@ -29,14 +29,14 @@ Public Class C2_3_P2
 
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim r0332 As New C2_3_P1
-        r0332.Show()
+        Dim frm As New C2_3_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim r0331 As New C2_4_P1
-        r0331.Show()
+        Dim frm As New C2_4_P1
+        frm.Show()
         Me.Close()
     End Sub
 
@@ -57,32 +57,32 @@ Public Class C2_3_P2
     ''' once, but the shown form stays open.
     ''' </summary>
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        Dim r0321 As New _1_1_Intro
-        r0321.Show()
+        Dim frm As New _1_1_Intro
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
-        Dim r0325 As New _1_2_Definition_of_hands
-        r0325.Show()
+        Dim frm As New _1_2_Definition_of_hands
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
-        Dim r0326 As New _1_3_HoldemRules
-        r0326.Show()
+        Dim frm As New _1_3_HoldemRules
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        Dim r0327 As New C2_1_P1
-        r0327.Show()
+        Dim frm As New C2_1_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Dim r0328 As New C2_2_P1
-        r0328.Show()
+        Dim frm As New C2_2_P1
+        frm.Show()
         Me.Close()
     End Sub
 
@@ -95,56 +95,56 @@ Public Class C2_3_P2
     ''' choosing the current chapter from the menu restarts it at page one.
     ''' </summary>
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
-        Dim r0329 As New C2_3_P1
-        r0329.Show()
+        Dim frm As New C2_3_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem38.Click
-        Dim r0330 As New C2_4_P1
-        r0330.Show()
+        Dim frm As New C2_4_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem13.Click
-        Dim r0333 As New C3_1_P1
-        r0333.Show()
+        Dim frm As New C3_1_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem33.Click
-        Dim r0334 As New C3_2_P1
-        r0334.Show()
+        Dim frm As New C3_2_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem34.Click
-        Dim r0335 As New C3_3_P1
-        r0335.Show()
+        Dim frm As New C3_3_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
-        Dim r0336 As New C3_4_P1
-        r0336.Show()
+        Dim frm As New C3_4_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
-        Dim r0337 As New C3_5_P1
-        r0337.Show()
+        Dim frm As New C3_5_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem24.Click
-        Dim r0338 As New C3_6_P1
-        r0338.Show()
+        Dim frm As New C3_6_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem35.Click
-        Dim r0339 As New C4_1o2_P1
-        r0339.Show()
+        Dim frm As New C4_1o2_P1
+        frm.Show()
         Me.Close()
     End Sub
 
@@ -153,38 +153,38 @@ Public Class C2_3_P2
     ''' entries land on the same page.
     ''' </summary>
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
-        Dim r0340 As New C4_1o2_P1
-        r0340.Show()
+        Dim frm As New C4_1o2_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
-        Dim r0341 As New C4_3_P1
-        r0341.Show()
+        Dim frm As New C4_3_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem27.Click
-        Dim r0342 As New C4_4_P1
-        r0342.Show()
+        Dim frm As New C4_4_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem30.Click
-        Dim r0343 As New C5_1_P1
-        r0343.Show()
+        Dim frm As New C5_1_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
-        Dim r0344 As New C5_2_P1
-        r0344.Show()
+        Dim frm As New C5_2_P1
+        frm.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem32.Click
-        Dim r0345 As New C5_3_P1
-        r0345.Show()
+        Dim frm As New C5_3_P1
+        frm.Show()
         Me.Close()
     End Sub
 
@@ -230,8 +230,8 @@ Public Class C2_3_P2
     ''' Continue moves forward to C2_4_P1, the same page the "2.4 Bluffing" menu entry opens.
     ''' </summary>
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
-        Dim r0301 As New C2_4_P1
-        r0301.Show()
+        Dim frm As New C2_4_P1
+        frm.Show()
         Me.Close()
     End Sub
 
@@ -239,8 +239,8 @@ Public Class C2_3_P2
     ''' Back returns to C2_3_P1, the first page of this chapter.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim r0302 As New C2_3_P1
-        r0302.Show()
+        Dim frm As New C2_3_P1
+        frm.Show()
         Me.Close()
     End Sub
 

@@ -7,14 +7,14 @@
 Public Class C5_1_P1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim Object1 As New C5_2_P1
-        Object1.Show()
+        Dim form As New C5_2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim Object1 As New C4_4_P2
-        Object1.Show()
+        Dim form As New C4_4_P2
+        form.Show()
         Me.Close()
     End Sub
 
@@ -29,32 +29,32 @@ Public Class C5_1_P1
     End Sub
 
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        Dim Object1 As New _1_1_Intro
-        Object1.Show()
+        Dim form As New _1_1_Intro
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
-        Dim Object1 As New _1_2_Definition_of_hands
-        Object1.Show()
+        Dim form As New _1_2_Definition_of_hands
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
-        Dim Object1 As New _1_3_HoldemRules
-        Object1.Show()
+        Dim form As New _1_3_HoldemRules
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        Dim Object1 As New C2_1_P1
-        Object1.Show()
+        Dim form As New C2_1_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Dim Object1 As New C2_2_P1
-        Object1.Show()
+        Dim form As New C2_2_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -63,50 +63,50 @@ Public Class C5_1_P1
     End Sub
 
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
-        Dim Object1 As New C2_3_P1
-        Object1.Show()
+        Dim form As New C2_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem38.Click
-        Dim Object1 As New C2_4_P1
-        Object1.Show()
+        Dim form As New C2_4_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem13.Click
-        Dim Object1 As New C3_1_P1
-        Object1.Show()
+        Dim form As New C3_1_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem33.Click
-        Dim Object1 As New C3_2_P1
-        Object1.Show()
+        Dim form As New C3_2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem34.Click
-        Dim Object1 As New C3_3_P1
-        Object1.Show()
+        Dim form As New C3_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
-        Dim Object1 As New C3_4_P1
-        Object1.Show()
+        Dim form As New C3_4_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
-        Dim Object1 As New C3_5_P1
-        Object1.Show()
+        Dim form As New C3_5_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem24.Click
-        Dim Object1 As New C3_6_P1
-        Object1.Show()
+        Dim form As New C3_6_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -115,26 +115,26 @@ Public Class C5_1_P1
     ''' behave identically.
     ''' </summary>
     Private Sub MenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem35.Click
-        Dim Object1 As New C4_1o2_P1
-        Object1.Show()
+        Dim form As New C4_1o2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
-        Dim Object1 As New C4_1o2_P1
-        Object1.Show()
+        Dim form As New C4_1o2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
-        Dim Object1 As New C4_3_P1
-        Object1.Show()
+        Dim form As New C4_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem27.Click
-        Dim Object1 As New C4_4_P1
-        Object1.Show()
+        Dim form As New C4_4_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -143,20 +143,20 @@ Public Class C5_1_P1
     ''' page restarts with new controls rather than staying as it was.
     ''' </summary>
     Private Sub MenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem30.Click
-        Dim Object1 As New C5_1_P1
-        Object1.Show()
+        Dim form As New C5_1_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
-        Dim Object1 As New C5_2_P1
-        Object1.Show()
+        Dim form As New C5_2_P1
+        form.Show()
         Me.Close()
     End Sub
 
     Private Sub MenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem32.Click
-        Dim Object1 As New C5_3_P1
-        Object1.Show()
+        Dim form As New C5_3_P1
+        form.Show()
         Me.Close()
     End Sub
 
@@ -166,20 +166,20 @@ Public Class C5_1_P1
     ''' glossary and about handlers below use the same guard with their own flags.
     ''' </summary>
     Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
-        Dim Object1 As New help
-        If help_short = 0 Then Object1.Show() : help_short = 1 : Object1.Activate()
+        Dim form As New help
+        If help_short = 0 Then form.Show() : help_short = 1 : form.Activate()
     End Sub
 
     Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
-        Dim Object1 As New Dictionary
+        Dim form As New Dictionary
         ' Activate runs before the flag is set here, the reverse of the help handler. The order
         ' does not change the result because both steps happen in the same click.
-        If glossary_short = 0 Then Object1.Show() : Object1.Activate() : glossary_short = 1
+        If glossary_short = 0 Then form.Show() : form.Activate() : glossary_short = 1
     End Sub
 
     Private Sub MenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem42.Click
-        Dim Object1 As New SW_Info
-        If sw_info_short = 0 Then Object1.Show() : Object1.Activate() : sw_info_short = 1
+        Dim form As New SW_Info
+        If sw_info_short = 0 Then form.Show() : form.Activate() : sw_info_short = 1
     End Sub
 
     ''' <summary>
@@ -188,8 +188,8 @@ Public Class C5_1_P1
     ''' </summary>
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
 
-        Dim Object1 As New C5_2_P1()
-        Object1.Show()
+        Dim form As New C5_2_P1()
+        form.Show()
         Me.Close()
 
     End Sub
@@ -199,8 +199,8 @@ Public Class C5_1_P1
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim Object1 As New C4_4_P2()
-        Object1.Show()
+        Dim form As New C4_4_P2()
+        form.Show()
         Me.Close()
 
     End Sub

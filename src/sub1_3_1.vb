@@ -33,8 +33,8 @@ Partial Public Class sub1_3_1
 
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim theApp8 As New C1_3_P4
-        theApp8.Show()
+        Dim form As New C1_3_P4
+        form.Show()
         Call Me.Close()
     End Sub
 
@@ -47,8 +47,8 @@ Partial Public Class sub1_3_1
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim theApp13 As New C1_3_P2
-        theApp13.Show()
+        Dim form As New C1_3_P2
+        form.Show()
         Call Me.Close()
     End Sub
 
@@ -71,14 +71,14 @@ Partial Public Class sub1_3_1
     ''' always builds a fresh instance.
     ''' </summary>
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
-        Dim theApp5 As New _1_1_Intro
-        theApp5.Show()
+        Dim form As New _1_1_Intro
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
-        Dim theApp As New _1_2_Definition_of_hands
-        theApp.Show()
+        Dim form As New _1_2_Definition_of_hands
+        form.Show()
         Call Me.Close()
     End Sub
 
@@ -87,20 +87,20 @@ Partial Public Class sub1_3_1
     ''' though this page's title is also "1.3 Hold'em rules".
     ''' </summary>
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
-        Dim theApp14 As New _1_3_HoldemRules
-        theApp14.Show()
+        Dim form As New _1_3_HoldemRules
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        Dim theApp28 As New C2_1_P1
-        theApp28.Show()
+        Dim form As New C2_1_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Dim theApp29 As New C2_2_P1
-        theApp29.Show()
+        Dim form As New C2_2_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
@@ -109,54 +109,50 @@ Partial Public Class sub1_3_1
     End Sub
 
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
-        Dim theApp30 As New C2_3_P1
-        theApp30.Show()
+        Dim form As New C2_3_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem38.Click
-        Dim theApp39 As New C2_4_P1
-        theApp39.Show()
+        Dim form As New C2_4_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem13.Click
-        Dim theApp3 As New C3_1_P1
-        theApp3.Show()
+        Dim form As New C3_1_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem33.Click
-        Dim theApp36 As New C3_2_P1
-        theApp36.Show()
+        Dim form As New C3_2_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
-    ''' <summary>
-    ''' theApp37 is also declared in MenuItem24_Click; each is a local in its own handler, so the
-    ''' names do not clash.
-    ''' </summary>
     Private Sub MenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem34.Click
-        Dim theApp37 As New C3_3_P1
-        theApp37.Show()
+        Dim form As New C3_3_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
-        Dim theApp38 As New C3_4_P1
-        theApp38.Show()
+        Dim form As New C3_4_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
-        Dim theApp9 As New C3_5_P1
-        theApp9.Show()
+        Dim form As New C3_5_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem24.Click
-        Dim theApp37 As New C3_6_P1
-        theApp37.Show()
+        Dim form As New C3_6_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
@@ -165,44 +161,44 @@ Partial Public Class sub1_3_1
     ''' both land on the same combined page.
     ''' </summary>
     Private Sub MenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem35.Click
-        Dim theApp40 As New C4_1o2_P1
-        theApp40.Show()
+        Dim form As New C4_1o2_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
-        Dim theApp40 As New C4_1o2_P1
-        theApp40.Show()
+        Dim form As New C4_1o2_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
-        Dim theApp41 As New C4_3_P1
-        theApp41.Show()
+        Dim form As New C4_3_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem27.Click
-        Dim theApp42 As New C4_4_P1
-        theApp42.Show()
+        Dim form As New C4_4_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem30.Click
-        Dim theApp35 As New C5_1_P1
-        theApp35.Show()
+        Dim form As New C5_1_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
-        Dim theApp436 As New C5_2_P1
-        theApp436.Show()
+        Dim form As New C5_2_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
     Private Sub MenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem32.Click
-        Dim theApp43 As New C5_3_P1
-        theApp43.Show()
+        Dim form As New C5_3_P1
+        form.Show()
         Call Me.Close()
     End Sub
 
@@ -212,11 +208,11 @@ Partial Public Class sub1_3_1
     ''' the line above is simply discarded. This handler never sets the flag back to 0.
     ''' </summary>
     Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
-        Dim theApp17 As New help
+        Dim form As New help
         If Module1.help_short = 0 Then
-            theApp17.Show()
+            form.Show()
             Module1.help_short = 1
-            theApp17.Activate()
+            form.Activate()
         End If
     End Sub
 
@@ -225,10 +221,10 @@ Partial Public Class sub1_3_1
     ''' window is opened while the flag stays at 1.
     ''' </summary>
     Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
-        Dim theApp16 As New Dictionary
+        Dim form As New Dictionary
         If Module1.glossary_short = 0 Then
-            theApp16.Show()
-            theApp16.Activate()
+            form.Show()
+            form.Activate()
             Module1.glossary_short = 1
         End If
     End Sub
@@ -239,10 +235,10 @@ Partial Public Class sub1_3_1
     ''' this form.
     ''' </summary>
     Private Sub MenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem42.Click
-        Dim theApp As New SW_Info
+        Dim form As New SW_Info
         If Module1.sw_info_short = 0 Then
-            theApp.Show()
-            theApp.Activate()
+            form.Show()
+            form.Activate()
             Module1.sw_info_short = 1
         End If
     End Sub
@@ -252,8 +248,8 @@ Partial Public Class sub1_3_1
     ''' page after the new one is shown.
     ''' </summary>
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
-        Dim theApp8 As New C1_3_P4
-        theApp8.Show()
+        Dim form As New C1_3_P4
+        form.Show()
         Call Me.Close()
     End Sub
 
@@ -261,8 +257,8 @@ Partial Public Class sub1_3_1
     ''' The "Back" button moves to C1_3_P2 in the same show-then-close order.
     ''' </summary>
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim theApp13 As New C1_3_P2
-        theApp13.Show()
+        Dim form As New C1_3_P2
+        form.Show()
         Call Me.Close()
 
     End Sub
